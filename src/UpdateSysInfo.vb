@@ -39,8 +39,9 @@ Public Class UpdateSysInfo
         curTypeReader.Close()
         conDB.Close()
 
+        FileCopy(strFilePath, strFilePath2 & ".new")
         My.Computer.FileSystem.DeleteFile(strFilePath2)
-        FileCopy(strFilePath, strFilePath2)
+        Rename(strFilePath2 & ".new", strFilePath2)
 
         objAdoCon = CreateObject("ADODB.Connection")
         objAdoRec = CreateObject("ADODB.Recordset")
@@ -54,7 +55,7 @@ Public Class UpdateSysInfo
         objAdoRec.Open(str3, objAdoCon, , 2)
         objAdoCon.close
         MsgBox("系統更新完畢!!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "訊息提示")
-        Process.Start("MSACCESS.EXE", strFilePath2)
+        Process.Start("MSACCESS.EXE", """" & strFilePath2 & """")
 
         Me.Close()
 

@@ -15,13 +15,28 @@ Public Class JobTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub OkReplacesTheLocalDatabaseWithTheRenewalAndMarksIt()
+    Private Shared Function LayOutDrives() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         My.Computer.FileSystem.CopyDirectory(Stubs & "/C:", dir & "/C:")
         My.Computer.FileSystem.CopyDirectory(Stubs & "/z:", dir & "/z:")
         Directory.SetCurrentDirectory(dir)
         Environment.SetEnvironmentVariable("PATH", Stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return dir
+    End Function
+
+    <Fact>
+    Public Sub OkKeepsTheLocalDatabaseWhenTheRenewalCannotBeCopied()
+        Dim dir As String = LayOutDrives()
+        File.Delete(dir & "/z:/Renewal.mdb")
+        Dim form As New Global.UpdateSysInfo.UpdateSysInfo()
+        form.Show()
+        Assert.Throws(Of FileNotFoundException)(Sub() CType(form.Controls("OK"), Button).PerformClick())
+        Assert.Equal(File.ReadAllBytes(Stubs & "/C:/Act/Telberio_Act.mdb"), File.ReadAllBytes(dir & "/C:/Act/Telberio_Act.mdb"))
+    End Sub
+
+    <Fact>
+    Public Sub OkReplacesTheLocalDatabaseWithTheRenewalAndMarksIt()
+        Dim dir As String = LayOutDrives()
 
         Dim closer As New Timer With {.Interval = 500}
         Dim caption As String = Nothing
