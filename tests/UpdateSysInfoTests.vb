@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mono.Data.Sqlite
 Imports Xunit
 
-Public Class JobTests
+Public Class UpdateSysInfoTests
     Private Shared ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
 
     <Fact>
